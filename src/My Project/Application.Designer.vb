@@ -1,0 +1,12 @@
+Namespace My
+    Partial Friend Class MyApplication
+        Public Sub New()
+            Me.EnableVisualStyles = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApp1.Form1
+        End Sub
+    End Class
+End Namespace
