@@ -86,8 +86,6 @@ Public Class Form1
     End Sub
 
     Private Sub quitter_Click(sender As Object, e As EventArgs) Handles quitter.Click
-        Dim form1 As New Form1
-        form1.Show()
         Me.Close()
     End Sub
 

@@ -32,9 +32,7 @@ Public Class LauncherTests
     Public Sub QuitterClosesTheForm()
         Dim form = Click(New Form1, "quitter")
         Assert.True(form.IsDisposed)
-        For Each other As Form In Application.OpenForms.Cast(Of Form).ToList()
-            other.Close()
-        Next
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
