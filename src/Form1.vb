@@ -13,6 +13,7 @@ Public Class Form1
         ' Start returns without waiting for the game to exit. A missing folder or executable
         ' raises an exception here, and it propagates out of this handler.
         p.Start()
+        p.Dispose()
     End Sub
     ''' <summary>
     ''' Same steps as chapitre1; only the folder name differs.
@@ -22,42 +23,49 @@ Public Class Form1
         p.StartInfo.WorkingDirectory = "chapitre2"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre3_Click(sender As Object, e As EventArgs) Handles chapitre3.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre3"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre4_Click(sender As Object, e As EventArgs) Handles chapitre4.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre4"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre5_Click(sender As Object, e As EventArgs) Handles chapitre5.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre5"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre6_Click(sender As Object, e As EventArgs) Handles chapitre6.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre6"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre7_Click(sender As Object, e As EventArgs) Handles chapitre7.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre7"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub chapitre8_Click(sender As Object, e As EventArgs) Handles chapitre8.Click
         Dim p As New Process
         p.StartInfo.WorkingDirectory = "chapitre8"
         p.StartInfo.FileName = "Game.exe"
         p.Start()
+        p.Dispose()
     End Sub
     Private Sub twitter_Click(sender As Object, e As EventArgs) Handles twitter.Click
         Dim url As String = "https://twitter.com/exampleartist"
